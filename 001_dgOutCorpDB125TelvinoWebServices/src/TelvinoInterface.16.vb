@@ -1,0 +1,4 @@
+Partial Public Class TelvinoInterface
+    Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+
+End Class
