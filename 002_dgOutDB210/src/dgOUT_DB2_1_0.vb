@@ -26,7 +26,7 @@ Public Class dgOUT_DB2_1_0
     ''' </summary>
     Private dblNULLVALUE As Double = 99999999.0#
 
-    Public Property DateTimeStr() As String
+    Public Property DateTimeStr() As String Implements PluginInterface.IOutputPlugin.DateTimeStr
         Get
             Return Me.strDATETIME
         End Get
@@ -35,7 +35,7 @@ Public Class dgOUT_DB2_1_0
         End Set
     End Property
 
-    Public Property JsnNum() As String
+    Public Property JsnNum() As String Implements PluginInterface.IOutputPlugin.JsnNum
         Get
             Return Me.strJSN
         End Get
@@ -47,7 +47,7 @@ Public Class dgOUT_DB2_1_0
     ''' <summary>
     ''' Same field as _HeaderRec; the writer reads it under both names.
     ''' </summary>
-    Public Property defHeader() As PluginInterface.PluginCommon.HeadRecType
+    Public Property defHeader() As PluginInterface.PluginCommon.HeadRecType Implements PluginInterface.IOutputPlugin.defHeader
         Get
             Return Me._HeaderRec
         End Get
@@ -373,6 +373,7 @@ Public Class dgOUT_DB2_1_0
                 ' One data row is written on every call, whether or not the header block was
                 ' written.
                 mystreamWriter.WriteLine(m31 & m1)
+                Return THIS_PROCEDCURE_PASSED
             End Using
 
         Catch ex As Exception

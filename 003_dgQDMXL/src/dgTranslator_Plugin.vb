@@ -348,7 +348,8 @@ Public Class dgTranslator_Plugin
                         Exit For
                     End If
                 Next
-                Do While Not MyReader.EndOfData
+                ' A first data row held from the header scan is still read when it is the last line.
+                Do While Not MyReader.EndOfData Or (row = headlineStr And headlineStr <> "")
                     recCount = -1
                     ' The first data row was already read during the header scan, so it is reused
                     ' here instead of reading a new line; clearing headlineStr makes every later
