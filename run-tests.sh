@@ -5,6 +5,10 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build BackEnd.slnx
 
+# The Telvino database stand-in: PostgreSQL with the telvino role, database and schema.
+bash stubs/telvino-db/setup.sh
+export TELVINO_DB="Host=127.0.0.1;Port=5432;Database=telvino;Username=telvino;Password=telvino"
+
 # The Telvino web-service stand-in, stopped by its process id when this script ends.
 ws_port=${TELVINO_WS_PORT:-5088}
 export TELVINO_WS_URL="http://127.0.0.1:$ws_port/"

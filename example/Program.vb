@@ -9,6 +9,7 @@ Module Program
     Function Main(ByVal args() As String) As Integer
         If args.Length < 3 Then
             Console.WriteLine("usage: example.exe <qdm.csv> db2 <output.csv> [defPath] [--nominal]")
+            Console.WriteLine("       example.exe <qdm.csv> corpdb <connection string> [defPath] [--nominal]")
             Return 2
         End If
         Dim inputFile As String = args(0)
@@ -36,6 +37,10 @@ Module Program
                 translator.LogFile = output & ".log"
                 translator.ConnString = ""
                 translator.OutputPlugin = New dgOutDB2_1_0.dgOUT_DB2_1_0
+            Case "corpdb"
+                translator.LogFile = IO.Path.Combine(IO.Path.GetTempPath(), "example-corpdb.log")
+                translator.ConnString = output
+                translator.OutputPlugin = New dgOutCorpDB_1_25.dgOUT_CorpDBV2
             Case Else
                 Console.WriteLine("unknown output kind: " & outputKind)
                 Return 2

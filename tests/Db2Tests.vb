@@ -11,19 +11,6 @@ Public Class Db2Tests
         Directory.CreateDirectory(Folder)
     End Sub
 
-    Private Function Meas(ByVal name As String, ByVal dir As String, ByVal nom As Double, ByVal actl As Double, Optional ByVal description As String = "") As Dcs_DataPullSessionInfo.MEASTYPE
-        Dim m As New Dcs_DataPullSessionInfo.MEASTYPE
-        m.MeasName = name
-        m.MeasDir = dir
-        m.nom = nom
-        m.ldl = nom - 1
-        m.udl = nom + 1
-        m.actl = actl
-        m.description = description
-        Return m
-    End Function
-
-    ''' <summary>Sets the writer up as the translators' base does, and exports one sample.</summary>
     Private Function Export(ByVal defPath As String, ByVal append As Boolean, ByVal jsn As String, ByVal ParamArray measures() As Dcs_DataPullSessionInfo.MEASTYPE) As Integer
         Dim header As New HeadRecType
         header.defPARTID = "P-7"
@@ -36,19 +23,7 @@ Public Class Db2Tests
     End Function
 
     Private Function Export(ByVal header As HeadRecType, ByVal append As Boolean, ByVal jsn As String, ByVal measures() As Dcs_DataPullSessionInfo.MEASTYPE) As Integer
-        Dim sample As New Dcs_DataPullSession_ChildInfo
-        sample.S_SequenceNumber = jsn
-        sample.S_DateTime = New Date(2026, 3, 4, 5, 6, 7)
-        sample.S_LIST_AUX_HEADERS.Add("Shift")
-        sample.S_LIST_AUX_VALUES.Add("Late")
-        Writer.OutputFileName = header.defOutFileName
-        Writer.AppendTextFile = append
-        Writer.JsnNum = jsn
-        Writer.DateTimeStr = sample.S_DateTime.ToString()
-        Writer.defHeader = header
-        Writer.LogFile = Path.Combine(Folder, "log.txt")
-        Writer.OriginalFileName = "input.csv"
-        Return Writer.ExportDataFrom_MeasTypeArray(New Dcs_DataPullSession_ChildInfo() {sample}, measures)
+        Return Host.Export(Writer, header, Sample(jsn, "Shift", "Late"), measures, Path.Combine(Folder, "log.txt"), "", append)
     End Function
 
     Private Function Lines() As String()

@@ -1,5 +1,6 @@
 Imports System.IO
 Imports ErrorsAndEvents
+Imports PluginInterface
 Imports PluginInterface.PluginCommon
 
 ''' <summary>
@@ -46,3 +47,42 @@ Public Class QdmRun
         Return Array.Find(OutputLines(), Function(l) l.StartsWith(label & ",")).Split(","c)
     End Function
 End Class
+
+''' <summary>Samples and measures as the translator hands them on, and the output plug-in set up as the translators' base does.</summary>
+Public Module Host
+    Public Function Meas(ByVal name As String, ByVal dir As String, ByVal nom As Double, ByVal actl As Double, Optional ByVal description As String = "") As Dcs_DataPullSessionInfo.MEASTYPE
+        Dim m As New Dcs_DataPullSessionInfo.MEASTYPE
+        m.MeasName = name
+        m.MeasDir = dir
+        m.nom = nom
+        m.ldl = nom - 1
+        m.udl = nom + 1
+        m.actl = actl
+        m.description = description
+        Return m
+    End Function
+
+    Public Function Sample(ByVal jsn As String, ByVal ParamArray auxHeadersAndValues() As String) As Dcs_DataPullSession_ChildInfo
+        Dim s As New Dcs_DataPullSession_ChildInfo
+        s.S_SequenceNumber = jsn
+        s.S_DateTime = New Date(2026, 3, 4, 5, 6, 7)
+        For i As Integer = 0 To auxHeadersAndValues.Length - 1 Step 2
+            s.S_LIST_AUX_HEADERS.Add(auxHeadersAndValues(i))
+            s.S_LIST_AUX_VALUES.Add(auxHeadersAndValues(i + 1))
+        Next
+        Return s
+    End Function
+
+    Public Function Export(ByVal plugin As IOutputPlugin, ByVal header As HeadRecType, ByVal s As Dcs_DataPullSession_ChildInfo, ByVal measures() As Dcs_DataPullSessionInfo.MEASTYPE, ByVal logFile As String, Optional ByVal connString As String = "", Optional ByVal append As Boolean = False) As Integer
+        plugin.OutputFileName = header.defOutFileName
+        plugin.AppendTextFile = append
+        plugin.ExportFormat = header.defOutFileFormat
+        plugin.JsnNum = s.S_SequenceNumber
+        plugin.DateTimeStr = s.S_DateTime.ToString()
+        plugin.defHeader = header
+        plugin.LogFile = logFile
+        plugin.OriginalFileName = "/data/qdm/input.csv"
+        plugin.ConnString = connString
+        Return plugin.ExportDataFrom_MeasTypeArray(New Dcs_DataPullSession_ChildInfo() {s}, measures)
+    End Function
+End Module
