@@ -88,16 +88,6 @@ Public Class TranslatorTests
         Assert.Equal("", withId.OutputLines().Last().Split(","c)(3))
     End Sub
 
-    Private Function Expected(ByVal name As String, ByVal nom As Double) As Dcs_DataPullSessionInfo.MEASTYPE
-        Dim m As New Dcs_DataPullSessionInfo.MEASTYPE
-        m.MeasName = name
-        m.MeasDir = "DEV"
-        m.nom = nom
-        m.ldl = nom - 1
-        m.udl = nom + 1
-        Return m
-    End Function
-
     <Fact>
     Public Sub ExpectedFeaturesValidateEachSample()
         Dim qdm() As String = {
@@ -105,20 +95,20 @@ Public Class TranslatorTests
             "Created Date Time,,,,,,2026-01-15 08:00:00,2026-01-15 09:00:00",
             "P1,DEV,Hole,10,-1,1,10.1,10.2"}
 
-        Run.Translator._ValidMeasArray = {Expected("P1", 10)}
+        Run.Translator._ValidMeasArray = {Meas("P1", "DEV", 10, 0)}
         Assert.Equal(1, Run.Translate(qdm))
         Assert.All(Run.Samples, Sub(s) Assert.Equal(1, s.Status))
         Assert.Equal(100.0, Run.Samples(0).PercentFeatureMatch)
 
         Dim wrongName As New QdmRun
-        wrongName.Translator._ValidMeasArray = {Expected("Q9", 10)}
+        wrongName.Translator._ValidMeasArray = {Meas("Q9", "DEV", 10, 0)}
         Assert.Equal(-2, wrongName.Translate(qdm))
         Assert.Equal(-2, wrongName.Samples(0).Status)
         Assert.Equal(" SampleID: [S1] - Failed MeasName Validation.", wrongName.Samples(0).ReportSentMessage)
         Assert.False(File.Exists(wrongName.Header.defOutFileName))
 
         Dim farOff As New QdmRun
-        farOff.Translator._ValidMeasArray = {Expected("P1", 100)}
+        farOff.Translator._ValidMeasArray = {Meas("P1", "DEV", 100, 0)}
         Assert.Equal(-3, farOff.Translate(qdm))
         Assert.Equal(-3, farOff.Samples(1).Status)
         Assert.Equal(" SampleID: [S2] - Failed Proximity Validation.", farOff.Samples(1).ReportSentMessage)
