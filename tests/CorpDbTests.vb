@@ -39,6 +39,7 @@ Public Class CorpDbTests
     <Fact>
     Public Sub LoadsOneHeaderRowAndOneRowPerMeasurement()
         Dim measures = {Meas("P1", "X", 10, 10.1, "Hole X"), Meas("P1", "Y", 20, 19.9), Meas("P2", "D", 5, 5.05)}
+        measures(0).url = 10.5
         Assert.Equal(3, Export(New dgOUT_CorpDBV2, Header(""), Sample(Jsn, "Shift", "Late", "Gauge", "G7"), measures, Log, ConnString))
         Dim t = Rows(Jsn)
         Assert.Equal(4, t.Rows.Count)
@@ -50,10 +51,17 @@ Public Class CorpDbTests
         Assert.Equal({"P1", "X", "Hole X", "Late", "G7", "input.csv", "Line 9"}, {first("feat_name"), first("meas_name"), first("meas_desc"), first("aux_1"), first("aux_2"), first("sourcefilename"), first("datasetname")})
         Assert.Equal(10.1, first("meas_actlual"))
         Assert.Equal(11.0, first("meas_usl"))
+        Assert.Equal(11.0, first("meas_url"))
         Assert.Equal(42, first("dataset_id"))
         Assert.Equal(New Date(2026, 3, 4, 5, 6, 7), first("measdatime"))
         Assert.Equal(1, first("batch_id"))
         Assert.Equal({"P1", "P1", "P2"}, t.Rows.Cast(Of DataRow)().Skip(1).Select(Function(r) r("feat_name")))
+    End Sub
+
+    <Fact>
+    Public Sub MeasurementTimeIsStoredTheSameUnderAnyCulture()
+        Assert.Equal(1, UnderCulture("fi-FI", Function() Export(New dgOUT_CorpDBV2, Header(""), Sample(Jsn), {Meas("P1", "X", 10, 10.1)}, Log, ConnString)))
+        Assert.Equal(New Date(2026, 3, 4, 5, 6, 7), Rows(Jsn).Rows(1)("measdatime"))
     End Sub
 
     <Fact>
@@ -85,22 +93,28 @@ Public Class CorpDbTests
 
     <Fact>
     Public Sub TranslatedSamplesLoadIntoTheDatabase()
+        Dim service As New TelvinoWebServices.TelvinoInterface() With {.Url = WebServiceTests.Location & "TELVINO/TelvinoWebServices.asmx"}
+        Dim known As String = "B-" & Guid.NewGuid().ToString("N")
+        Dim unknown As String = known & "-new"
+        Dim knownId As Integer = service.GetOrCreateBatchID(known, 1, 1, 1, 1)
         Dim run As New QdmRun
         run.Translator.OutputPlugin = New dgOUT_CorpDBV2
         run.Translator.ConnString = ConnString
         run.Header.defPath = "URL:" & WebServiceTests.Location
         run.Translate("Feature,Characteristic,Description,Nominal,LSL,USL," & Jsn & "-1," & Jsn & "-2",
                       "Created Date Time,,,,,,2026-01-15 08:00:00,2026-01-15 09:00:00",
-                      "Batch Name,,,,,,L1,L1",
+                      "Batch Name,,,,,," & known & "," & unknown,
                       "P1,X,Hole X,10,-0.5,0.5,10.1,10.2",
                       "P2,X,Hole X,10,-0.5,0.5,10.3,10.4")
         For Each s In run.Samples
             Assert.Equal(1, s.Status)
             Assert.Equal(2, s.FeaturesLoaded)
-            Dim t = Rows(s.S_SequenceNumber)
-            Assert.Equal(3, t.Rows.Count)
-            Assert.True(t.Rows(1)("batch_id") > 0)
+            Assert.Equal(3, Rows(s.S_SequenceNumber).Rows.Count)
         Next
         Assert.Equal(10.4, Rows(Jsn & "-2").Rows(2)("meas_actlual"))
+        ' The file's batch name is only looked up in the web service, never created there.
+        Assert.Equal(knownId, Rows(Jsn & "-1").Rows(1)("batch_id"))
+        Assert.Equal(-1, Rows(Jsn & "-2").Rows(1)("batch_id"))
+        Assert.Equal(-1, service.GetBatchIDByName(unknown, -1))
     End Sub
 End Class

@@ -73,6 +73,17 @@ Public Module Host
         Return s
     End Function
 
+    ''' <summary>What the call answers when the thread runs under the named culture.</summary>
+    Public Function UnderCulture(Of T)(ByVal name As String, ByVal run As Func(Of T)) As T
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo(name)
+        Try
+            Return run()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Function
+
     Public Function Export(ByVal plugin As IOutputPlugin, ByVal header As HeadRecType, ByVal s As Dcs_DataPullSession_ChildInfo, ByVal measures() As Dcs_DataPullSessionInfo.MEASTYPE, ByVal logFile As String, Optional ByVal connString As String = "", Optional ByVal append As Boolean = False) As Integer
         plugin.OutputFileName = header.defOutFileName
         plugin.AppendTextFile = append

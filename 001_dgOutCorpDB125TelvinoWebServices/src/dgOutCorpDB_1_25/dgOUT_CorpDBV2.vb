@@ -409,7 +409,7 @@ Public Class dgOUT_CorpDBV2
                         Dim szBATCHONLY As String = row.Substring(row.IndexOf("BATCHONLY:") + "BATCHONLY:".Length).Trim()
                         If szBATCHONLY.Length > 0 Then
                             BatchName = szBATCHONLY
-                            UseBatchName = True
+                            UseBatchName = False
                         End If
                     ElseIf row.Contains("URL:") Then
                         AddStatusLog("** contains URL - " & row, LogFile, ralnezoLogLevel.extensive)
@@ -487,7 +487,7 @@ Public Class dgOUT_CorpDBV2
 
 
             AddStatusLog("strDATETIME: " & strDATETIME, LogFile, ralnezoLogLevel.extensive)
-            SQLHDR += "'" & CDate(strDATETIME).ToString("MM/dd/yyyy HH:mm:ss")
+            SQLHDR += "'" & CDate(strDATETIME).ToString("MM/dd/yyyy HH:mm:ss", CultureInfo.InvariantCulture)
             SQLHDR += "'"
             SQLHDR += ","
 
@@ -552,7 +552,7 @@ Public Class dgOUT_CorpDBV2
                 If vMeasTypeClass.lrl = 0.0 Or vMeasTypeClass.lrl > vMeasTypeClass.ldl Or vMeasTypeClass.lrl = Math.Abs(dblNULLVALUE) Then
                     vMeasTypeClass.lrl = vMeasTypeClass.ldl
                 End If
-                If vMeasTypeClass.url = 0.0 Or vMeasTypeClass.url < vMeasTypeClass.ldl Or vMeasTypeClass.url = dblNULLVALUE Then
+                If vMeasTypeClass.url = 0.0 Or vMeasTypeClass.url < vMeasTypeClass.udl Or vMeasTypeClass.url = dblNULLVALUE Then
                     vMeasTypeClass.url = vMeasTypeClass.udl
                 End If
                 AddStatusLog("  actl:" & vMeasTypeClass.actl.ToString(System.Globalization.CultureInfo.InvariantCulture), LogFile, ralnezoLogLevel.extensive)
@@ -679,16 +679,16 @@ Public Class dgOUT_CorpDBV2
             If IsNothing(SampleArray(0)) Then
                 AddStatusLog(" SampleArray(0) is nothing ", LogFile, ralnezoLogLevel.minimal)
             Else
-                If IsNothing(SampleArray(0).ReportSentMessage) Then
+                If Not IsNothing(SampleArray(0).ReportSentMessage) Then
                     AddStatusLog(" SampleArray(0).ReportSentMessage.Length : " & SampleArray(0).ReportSentMessage.Length, LogFile, ralnezoLogLevel.minimal)
                 Else
-                    AddStatusLog(" SampleArray(0).ReportSentMessage is not nothing ", LogFile, ralnezoLogLevel.minimal)
+                    AddStatusLog(" SampleArray(0).ReportSentMessage is nothing ", LogFile, ralnezoLogLevel.minimal)
                 End If
 
             End If
 
 
-            If (SampleArray(0).ReportSentMessage.Length > 0) Then
+            If (Not String.IsNullOrEmpty(SampleArray(0).ReportSentMessage)) Then
                 SampleArray(0).ReportSentMessage &= LoggingSB.ToString()
             Else
                 SampleArray(0).ReportSentMessage = LoggingSB.ToString()
@@ -878,6 +878,7 @@ returnLabel:
             AddStatusLog(LogIndent2 & "DataSet_ID:" & DATASET_ID & ",P_ID:" & p_id & ",Return:" & retval, LogFile, ralnezoLogLevel.minimal)
 
         Catch ex As Exception
+            retval = -1
             AddStatusLog(String.Format("{0}Error in {1}:DataSet_ID: {2},P_ID: {3},FAILURE" & Environment.NewLine & "       {4}", LogIndent2, METHOD_NAME, DATASET_ID, p_id, ex.Message), LogFile, ralnezoLogLevel.minimal)
         End Try
         cmd = Nothing
@@ -900,7 +901,7 @@ returnLabel:
                     With .Parameters
                         .Add("v_dataset_id", OleDb.OleDbType.[Integer]).Direction = ParameterDirection.Input
                         .Item("v_dataset_id").Value = Convert.ToInt64(DATASET_ID)
-                        .Add("P_id", OleDb.OleDbType.[Integer]).Direction = ParameterDirection.Input
+                        .Add("P_id", OleDb.OleDbType.BigInt).Direction = ParameterDirection.Input
                         .Item("P_id").Value = Convert.ToInt64(p_id)
                         .Add("Childid", OleDb.OleDbType.[Integer]).Direction = ParameterDirection.Input
                         .Item("Childid").Value = Convert.ToInt64(ChildId)
