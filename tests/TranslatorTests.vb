@@ -45,6 +45,17 @@ Public Class TranslatorTests
     End Sub
 
     <Fact>
+    Public Sub EachColumnAndEachRowIsReadOnce()
+        Run.Translate("Feature,Characteristic,Description,Nominal,USL,LSL,S1",
+                      "Created Date Time,,,,,,",
+                      "P1,X,Hole X,10,0.5,-0.5,10.1",
+                      "P1,X,Hole X,10,0.5,-0.5,10.1",
+                      "P1,Y,Hole X,10,0.5,-0.5,10.2")
+        Assert.Equal("S1", Assert.Single(Run.Samples).S_SequenceNumber)
+        Assert.Equal(3, Run.Samples(0).FeaturesRead)
+    End Sub
+
+    <Fact>
     Public Sub AuxRowsGoIntoEachSamplesAuxLists()
         Run.Translate("Feature,Characteristic,Description,Nominal,LSL,USL,S1,S2",
                       "Created Date Time,,,,,,2026-01-15 08:00:00,2026-01-15 09:00:00",
@@ -86,6 +97,10 @@ Public Class TranslatorTests
         withId.Header.defPath = "LINE3;BATCHID:12"
         withId.Translate(TwoSamples)
         Assert.Equal("", withId.OutputLines().Last().Split(","c)(3))
+
+        Dim underscore As New QdmRun
+        Assert.Equal(1, underscore.Translate(TwoSamples.Select(Function(l) l.Replace(",L2", ",_L2")).ToArray()))
+        Assert.Equal("_L2", underscore.OutputLines().Last().Split(","c)(3))
     End Sub
 
     <Fact>
@@ -112,6 +127,10 @@ Public Class TranslatorTests
         Assert.Equal(-3, farOff.Translate(qdm))
         Assert.Equal(-3, farOff.Samples(1).Status)
         Assert.Equal(" SampleID: [S2] - Failed Proximity Validation.", farOff.Samples(1).ReportSentMessage)
+
+        Dim noFeatures As New QdmRun
+        noFeatures.Translator._ValidMeasArray = {Meas("P1", "DEV", 10, 0)}
+        Assert.Equal(-2, noFeatures.Translate(qdm.Take(2).ToArray()))
     End Sub
 
     <Fact>

@@ -225,10 +225,10 @@ Public Class dgTranslator_Plugin
                             UDLidx = Array.IndexOf(headers, "USL")
                             MeasValueIdx = -1
                             If UDLidx > -1 Then MeasValueIdx = UDLidx + 1
-                            If LDLidx > MeasValueIdx Then MeasValueIdx = LDLidx + 1
-                            If NominalIdx > MeasValueIdx Then MeasValueIdx = NominalIdx + 1
-                            If measDescriptionIdx > MeasValueIdx Then MeasValueIdx = measDescriptionIdx + 1
-                            If measNameIdx > MeasValueIdx Then MeasValueIdx = measNameIdx + 1
+                            If LDLidx > -1 AndAlso LDLidx >= MeasValueIdx Then MeasValueIdx = LDLidx + 1
+                            If NominalIdx > -1 AndAlso NominalIdx >= MeasValueIdx Then MeasValueIdx = NominalIdx + 1
+                            If measDescriptionIdx > -1 AndAlso measDescriptionIdx >= MeasValueIdx Then MeasValueIdx = measDescriptionIdx + 1
+                            If measNameIdx > -1 AndAlso measNameIdx >= MeasValueIdx Then MeasValueIdx = measNameIdx + 1
                     
                         ElseIf row.StartsWith(strDateCol) Then
                             ModelValidated = True
@@ -363,7 +363,7 @@ Public Class dgTranslator_Plugin
                         For p = 0 To headers.GetUpperBound(0)
                             headers(p) = headers(p).Replace(",", " ").Replace("""", "")
                         Next
-                        headlineStr = row
+                        headlineStr = ""
                         row = String.Join(",", headers)
                     End If
 
@@ -543,9 +543,9 @@ Public Class dgTranslator_Plugin
                         If UseBatchName = False Then
 
                             If hdrBATCHname.Contains("_") Then
-                                Dim testnumstr As String = hdrBATCHname.Substring(0, hdrBATCHname.IndexOf("_") - 1)
+                                Dim testnumstr As String = hdrBATCHname.Substring(0, hdrBATCHname.IndexOf("_"))
                                 Dim testnum As Integer = -1
-                                If Int32.TryParse(testnumstr, testnum) = False Then
+                                If Int32.TryParse(testnumstr, testnum) Then
                                     BatchDatasetID = testnum
                                     hdrBATCHname = hdrBATCHname.Substring(hdrBATCHname.IndexOf("_"))
                                 End If
@@ -594,9 +594,9 @@ Public Class dgTranslator_Plugin
                     ' Percentages are taken over every feature read, not over the matched ones.
                     ' For example, 45 matches out of 50 rows gives 90%.
                     numNominals = SampleArray(recCount).FeaturesRead
-                    SampleArray(recCount).PercentFeatureMatch = CDbl(NumValidFeatureMatches) / CDbl(numNominals) * 100.0
-                    SampleArray(recCount).PercentInSpecMatch = CDbl(NumValidSpecMatches) / CDbl(numNominals) * 100.0
-                    SampleArray(recCount).PercentProximityMatch = CDbl(NumValidProximityMatches) / CDbl(numNominals) * 100.0
+                    SampleArray(recCount).PercentFeatureMatch = If(numNominals > 0, CDbl(NumValidFeatureMatches) / CDbl(numNominals) * 100.0, 0.0)
+                    SampleArray(recCount).PercentInSpecMatch = If(numNominals > 0, CDbl(NumValidSpecMatches) / CDbl(numNominals) * 100.0, 0.0)
+                    SampleArray(recCount).PercentProximityMatch = If(numNominals > 0, CDbl(NumValidProximityMatches) / CDbl(numNominals) * 100.0, 0.0)
                     SampleArray(recCount).NumFeatureMatch = NumValidFeatureMatches
                     SampleArray(recCount).NumProximityMatch = NumValidProximityMatches
                     SampleArray(recCount).NumInSpecMatch = NumValidSpecMatches
