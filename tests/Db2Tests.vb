@@ -46,6 +46,12 @@ Public Class Db2Tests
     End Sub
 
     <Fact>
+    Public Sub DateAndTimeAreWrittenTheSameUnderAnyCulture()
+        UnderCulture("fi-FI", Function() Export("", False, "J1", Meas("P1", "X", 10, 10.25)))
+        Assert.Equal("J1,03/04/2026,05:06:07,,Late,10.250000", Lines().Last())
+    End Sub
+
+    <Fact>
     Public Sub AppendModeWritesTheHeaderBlockOnceAndOverwriteModeReplacesTheFile()
         Export("", True, "J1", Meas("P1", "X", 10, 10.1))
         Export("", True, "J2", Meas("P1", "X", 10, 10.2))

@@ -226,9 +226,7 @@ Public Class dgOUT_DB2_1_0
 
                 m0 = "JSN,DATE,TIME"
                 m1 = ""
-                ' No culture is passed here, so "/" and ":" in these formats take the current
-                ' culture's date and time separators, unlike the numeric cells.
-                m31 = tmpChild.S_SequenceNumber & "," & tmpChild.S_DateTime.ToString("MM/dd/yyyy") & "," + tmpChild.S_DateTime.ToString("HH:mm:ss")
+                m31 = tmpChild.S_SequenceNumber & "," & tmpChild.S_DateTime.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "," + tmpChild.S_DateTime.ToString("HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
                 m32 = ""
                 If batch_enable Then
                     m0 = m0 & ",BATCH"
