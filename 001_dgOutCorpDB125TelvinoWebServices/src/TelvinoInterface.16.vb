@@ -1,4 +1,0 @@
-Partial Public Class TelvinoInterface
-    Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
-
-End Class
