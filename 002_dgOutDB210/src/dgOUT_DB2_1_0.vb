@@ -193,89 +193,89 @@ Public Class dgOUT_DB2_1_0
 
                 Dim batch_enable As Boolean = True
 
-                Dim m0 As String
-                Dim m1 As String
-                Dim m2 As String
-                Dim m3 As String
-                Dim m4 As String
-                Dim m5 As String
-                Dim m6 As String
-                Dim m7 As String
-                Dim m8 As String
-                Dim m9 As String
-                Dim m10 As String
-                Dim m11 As String
-                Dim m12 As String
-                Dim m13 As String
-                Dim m14 As String
-                Dim m15 As String
-                Dim m16 As String
-                Dim m17 As String
-                Dim m18 As String
-                Dim m19 As String
-                Dim m20 As String
-                Dim m21 As String
-                Dim m22 As String
-                Dim m23 As String
-                Dim m24 As String
-                Dim m25 As String
-                Dim m26 As String
-                Dim m27 As String
-                Dim m31 As String
-                Dim m32 As String
+                Dim columnNamesRow As String
+                Dim actualCells As String
+                Dim colIdRow As String
+                Dim xPosRow As String
+                Dim yPosRow As String
+                Dim zPosRow As String
+                Dim nominalRow As String
+                Dim lslRow As String
+                Dim uslRow As String
+                Dim lrlRow As String
+                Dim urlRow As String
+                Dim vectorIRow As String
+                Dim vectorJRow As String
+                Dim vectorKRow As String
+                Dim descriptionRow As String
+                Dim areaRow As String
+                Dim aliasNameRow As String
+                Dim classificationRow As String
+                Dim statisticsRuleRow As String
+                Dim rootFeatureText1Row As String
+                Dim rootFeatureText2Row As String
+                Dim rootFeatureText3Row As String
+                Dim rootFeatureText4Row As String
+                Dim rootFeatureText5Row As String
+                Dim rootFeatureText6Row As String
+                Dim shiftRow As String
+                Dim featTypeRow As String
+                Dim relationshipCalculationMethodRow As String
+                Dim sampleCells As String
+                Dim emptyCells As String
 
-                m0 = "JSN,DATE,TIME"
-                m1 = ""
-                m31 = tmpChild.S_SequenceNumber & "," & tmpChild.S_DateTime.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "," + tmpChild.S_DateTime.ToString("HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
-                m32 = ""
+                columnNamesRow = "JSN,DATE,TIME"
+                actualCells = ""
+                sampleCells = tmpChild.S_SequenceNumber & "," & tmpChild.S_DateTime.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "," + tmpChild.S_DateTime.ToString("HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture)
+                emptyCells = ""
                 If batch_enable Then
-                    m0 = m0 & ",BATCH"
-                    m32 = m32 + ","
-                    m31 = m31 & "," & batchsuffix
+                    columnNamesRow = columnNamesRow & ",BATCH"
+                    emptyCells = emptyCells + ","
+                    sampleCells = sampleCells & "," & batchsuffix
                 End If
                 For Each tmp_str As String In tmpChild.S_LIST_AUX_HEADERS
-                    m0 = m0 & "," & tmp_str
-                    m32 = m32 + ","
+                    columnNamesRow = columnNamesRow & "," & tmp_str
+                    emptyCells = emptyCells + ","
                 Next
-                If m32 > "" Then m32 = m32.Substring(0, m32.Length)
+                If emptyCells > "" Then emptyCells = emptyCells.Substring(0, emptyCells.Length)
                 ' Aux values follow the batch cell in list order. They must match
                 ' S_LIST_AUX_HEADERS in count and order, otherwise every actual value in the row
                 ' shifts columns.
                 For Each tmp_str As String In tmpChild.S_LIST_AUX_VALUES
-                    m31 = m31 & "," & tmp_str
+                    sampleCells = sampleCells & "," & tmp_str
                 Next
 
                 ' Each definition row starts with its label and two empty cells, which sit under
-                ' JSN, DATE and TIME. Then m32 adds one empty cell per BATCH and aux column, so
-                ' feature values land under the feature names in m0. Example: BATCH plus two aux
-                ' headers gives m32 ",,,", so "COL_ID,,,,," fills six columns and the first COL_ID
+                ' JSN, DATE and TIME. Then emptyCells adds one empty cell per BATCH and aux column, so
+                ' feature values land under the feature names in columnNamesRow. Example: BATCH plus two aux
+                ' headers gives emptyCells ",,,", so "COL_ID,,,,," fills six columns and the first COL_ID
                 ' value is the seventh.
-                m2 = "COL_ID,," & m32
-                m3 = "XPOS,," & m32
-                m4 = "YPOS,," & m32
-                m5 = "ZPOS,," & m32
-                m6 = "NOMS,," & m32
-                m7 = "LSL,," & m32
-                m8 = "USL,," & m32
-                m9 = "LRL,," & m32
-                m10 = "URL,," & m32
-                m11 = "VECTOR_I,," & m32
-                m12 = "VECTOR_J,," & m32
-                m13 = "VECTOR_K,," & m32
-                m14 = "DESCRIPTION,," & m32
-                m15 = "AREA,," & m32
-                m16 = "ALIASNAME,," & m32
-                m17 = "Classification,," & m32
-                m18 = "StatisticsRule,," & m32
-                m19 = "RootFeatureText1,," & m32
-                m20 = "RootFeatureText2,," & m32
-                m21 = "RootFeatureText3,," & m32
-                m22 = "RootFeatureText4,," & m32
-                m23 = "RootFeatureText5,," & m32
-                m24 = "RootFeatureText6,," & m32
-                m25 = "SHIFT,," & m32
-                m26 = "FEAT_TYPE,," & m32
-                m27 = "RelationshipCalculationMethod,," & m32
+                colIdRow = "COL_ID,," & emptyCells
+                xPosRow = "XPOS,," & emptyCells
+                yPosRow = "YPOS,," & emptyCells
+                zPosRow = "ZPOS,," & emptyCells
+                nominalRow = "NOMS,," & emptyCells
+                lslRow = "LSL,," & emptyCells
+                uslRow = "USL,," & emptyCells
+                lrlRow = "LRL,," & emptyCells
+                urlRow = "URL,," & emptyCells
+                vectorIRow = "VECTOR_I,," & emptyCells
+                vectorJRow = "VECTOR_J,," & emptyCells
+                vectorKRow = "VECTOR_K,," & emptyCells
+                descriptionRow = "DESCRIPTION,," & emptyCells
+                areaRow = "AREA,," & emptyCells
+                aliasNameRow = "ALIASNAME,," & emptyCells
+                classificationRow = "Classification,," & emptyCells
+                statisticsRuleRow = "StatisticsRule,," & emptyCells
+                rootFeatureText1Row = "RootFeatureText1,," & emptyCells
+                rootFeatureText2Row = "RootFeatureText2,," & emptyCells
+                rootFeatureText3Row = "RootFeatureText3,," & emptyCells
+                rootFeatureText4Row = "RootFeatureText4,," & emptyCells
+                rootFeatureText5Row = "RootFeatureText5,," & emptyCells
+                rootFeatureText6Row = "RootFeatureText6,," & emptyCells
+                shiftRow = "SHIFT,," & emptyCells
+                featTypeRow = "FEAT_TYPE,," & emptyCells
+                relationshipCalculationMethodRow = "RelationshipCalculationMethod,," & emptyCells
                 ' j only advances for non-Nothing entries, so COL_ID numbers run 0, 1, 2 without
                 ' gaps. A Nothing entry adds no cell to any row, which keeps all rows the same
                 ' width.
@@ -283,94 +283,93 @@ Public Class dgOUT_DB2_1_0
                 For Each tmp In MeasArr
                     If Not tmp Is Nothing Then
                         j += 1
-                        Dim jnum As Integer = j
-                        m2 = m2 & "," & CStr(jnum)  'COLUMNNUMBER
+                        colIdRow = colIdRow & "," & CStr(j)  'COLUMNNUMBER
                         ' Six fixed decimals, e.g. 12.5 becomes "12.500000" and -0.1234567 becomes
                         ' "-0.123457".
-                        m3 = m3 & "," & tmp.xnom.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
-                        m4 = m4 & "," & tmp.ynom.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
-                        m5 = m5 & "," & tmp.znom.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
-                        m6 = m6 & "," & tmp.nom.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture) 'NOMINAL
-                        m7 = m7 & "," & tmp.ldl.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
-                        m8 = m8 & "," & tmp.udl.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
-                        m9 = m9 & "," & tmp.lrl.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
-                        m10 = m10 & "," & tmp.url.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
-                        m11 = m11 & "," & tmp.veci.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
-                        m12 = m12 & "," & tmp.vecj.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
-                        m13 = m13 & "," & tmp.veck.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
+                        xPosRow = xPosRow & "," & tmp.xnom.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
+                        yPosRow = yPosRow & "," & tmp.ynom.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
+                        zPosRow = zPosRow & "," & tmp.znom.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
+                        nominalRow = nominalRow & "," & tmp.nom.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture) 'NOMINAL
+                        lslRow = lslRow & "," & tmp.ldl.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
+                        uslRow = uslRow & "," & tmp.udl.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
+                        lrlRow = lrlRow & "," & tmp.lrl.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
+                        urlRow = urlRow & "," & tmp.url.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
+                        vectorIRow = vectorIRow & "," & tmp.veci.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
+                        vectorJRow = vectorJRow & "," & tmp.vecj.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
+                        vectorKRow = vectorKRow & "," & tmp.veck.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
                         ' Text fields go in unquoted, so a comma or line break inside a
                         ' description or name would add cells or rows. Values are expected to be
                         ' free of them.
-                        m14 = m14 & "," & tmp.description
-                        m15 = m15 & "," & tmp.area
-                        m16 = m16 & "," & tmp.aliasName
-                        m17 = m17 & "," & tmp.classification
-                        m19 = m19 & "," & tmp.rootText1
-                        m20 = m20 & "," & tmp.rootText2
-                        m21 = m21 & "," & tmp.rootText3
-                        m22 = m22 & "," & tmp.rootText4
-                        m23 = m23 & "," & tmp.rootText5
-                        m24 = m24 & "," & tmp.rootText6
-                        m25 = m25 & "," & tmp.shift
-                        m26 = m26 & "," & tmp.feature_type
+                        descriptionRow = descriptionRow & "," & tmp.description
+                        areaRow = areaRow & "," & tmp.area
+                        aliasNameRow = aliasNameRow & "," & tmp.aliasName
+                        classificationRow = classificationRow & "," & tmp.classification
+                        rootFeatureText1Row = rootFeatureText1Row & "," & tmp.rootText1
+                        rootFeatureText2Row = rootFeatureText2Row & "," & tmp.rootText2
+                        rootFeatureText3Row = rootFeatureText3Row & "," & tmp.rootText3
+                        rootFeatureText4Row = rootFeatureText4Row & "," & tmp.rootText4
+                        rootFeatureText5Row = rootFeatureText5Row & "," & tmp.rootText5
+                        rootFeatureText6Row = rootFeatureText6Row & "," & tmp.rootText6
+                        shiftRow = shiftRow & "," & tmp.shift
+                        featTypeRow = featTypeRow & "," & tmp.feature_type
                         ' These two rows get an empty cell per feature so they keep the same width
                         ' as the other definition rows.
-                        m18 = m18 & ","
-                        m27 = m27 & ","
+                        statisticsRuleRow = statisticsRuleRow & ","
+                        relationshipCalculationMethodRow = relationshipCalculationMethodRow & ","
 
                         ' Column names join name and direction, e.g. "P1" and "X" give "P1_X". A
                         ' blank direction leaves just the name, so two features with the same name
                         ' and blank direction get identical column names.
                         If tmp.MeasDir.Trim.Length > 0 Then
-                            m0 = m0 & "," & tmp.MeasName.Trim & "_" & tmp.MeasDir.Trim
+                            columnNamesRow = columnNamesRow & "," & tmp.MeasName.Trim & "_" & tmp.MeasDir.Trim
                         Else
-                            m0 = m0 & "," & tmp.MeasName.Trim
+                            columnNamesRow = columnNamesRow & "," & tmp.MeasName.Trim
                         End If
                         ' An actual equal to the dblNULLVALUE marker is written as an empty cell
                         ' rather than as 99999999.000000. The comparison is exact, so only that
                         ' value matches.
                         If tmp.actl = dblNULLVALUE Then
-                            m1 = m1 + ","
+                            actualCells = actualCells + ","
                         Else
-                            m1 = m1 & "," & tmp.actl.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
+                            actualCells = actualCells & "," & tmp.actl.ToString(STR_FIXED_DIGITS_FORMAT, dcsCulture)
                         End If
                     End If
                 Next
                 If Is_NewTable Or Not Is_NewTable And Not bAppendTextFile Then
-                    mystreamWriter.WriteLine(m2)
-                    mystreamWriter.WriteLine(m3)
-                    mystreamWriter.WriteLine(m4)
-                    mystreamWriter.WriteLine(m5)
-                    mystreamWriter.WriteLine(m6)
-                    mystreamWriter.WriteLine(m7)
-                    mystreamWriter.WriteLine(m8)
-                    mystreamWriter.WriteLine(m9)
-                    mystreamWriter.WriteLine(m10)
-                    mystreamWriter.WriteLine(m11)
-                    mystreamWriter.WriteLine(m12)
-                    mystreamWriter.WriteLine(m13)
-                    mystreamWriter.WriteLine(m14)
-                    mystreamWriter.WriteLine(m15)
-                    mystreamWriter.WriteLine(m16)
-                    mystreamWriter.WriteLine(m17)
-                    mystreamWriter.WriteLine(m18)
-                    mystreamWriter.WriteLine(m19)
-                    mystreamWriter.WriteLine(m20)
-                    mystreamWriter.WriteLine(m21)
-                    mystreamWriter.WriteLine(m22)
-                    mystreamWriter.WriteLine(m23)
-                    mystreamWriter.WriteLine(m24)
-                    mystreamWriter.WriteLine(m25)
-                    mystreamWriter.WriteLine(m26)
-                    mystreamWriter.WriteLine(m27)
+                    mystreamWriter.WriteLine(colIdRow)
+                    mystreamWriter.WriteLine(xPosRow)
+                    mystreamWriter.WriteLine(yPosRow)
+                    mystreamWriter.WriteLine(zPosRow)
+                    mystreamWriter.WriteLine(nominalRow)
+                    mystreamWriter.WriteLine(lslRow)
+                    mystreamWriter.WriteLine(uslRow)
+                    mystreamWriter.WriteLine(lrlRow)
+                    mystreamWriter.WriteLine(urlRow)
+                    mystreamWriter.WriteLine(vectorIRow)
+                    mystreamWriter.WriteLine(vectorJRow)
+                    mystreamWriter.WriteLine(vectorKRow)
+                    mystreamWriter.WriteLine(descriptionRow)
+                    mystreamWriter.WriteLine(areaRow)
+                    mystreamWriter.WriteLine(aliasNameRow)
+                    mystreamWriter.WriteLine(classificationRow)
+                    mystreamWriter.WriteLine(statisticsRuleRow)
+                    mystreamWriter.WriteLine(rootFeatureText1Row)
+                    mystreamWriter.WriteLine(rootFeatureText2Row)
+                    mystreamWriter.WriteLine(rootFeatureText3Row)
+                    mystreamWriter.WriteLine(rootFeatureText4Row)
+                    mystreamWriter.WriteLine(rootFeatureText5Row)
+                    mystreamWriter.WriteLine(rootFeatureText6Row)
+                    mystreamWriter.WriteLine(shiftRow)
+                    mystreamWriter.WriteLine(featTypeRow)
+                    mystreamWriter.WriteLine(relationshipCalculationMethodRow)
                     ' The column-name row goes last in the header block so it sits directly above
                     ' the data rows.
-                    mystreamWriter.WriteLine(m0)
+                    mystreamWriter.WriteLine(columnNamesRow)
                     Is_NewTable = False
                 End If
                 ' One data row is written on every call, whether or not the header block was
                 ' written.
-                mystreamWriter.WriteLine(m31 & m1)
+                mystreamWriter.WriteLine(sampleCells & actualCells)
                 Return THIS_PROCEDCURE_PASSED
             End Using
 
