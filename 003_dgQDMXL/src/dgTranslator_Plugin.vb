@@ -116,7 +116,7 @@ Public Class dgTranslator_Plugin
         Dim AuxVALUESarrayLIST As New ArrayList
         Dim AuxVALUES As List(Of String)
         Dim Delimiter_in_File As String = ","
-        Dim char_translated As String = ""
+        Dim lineValues As String = ""
         Dim newHeader As New HeadRecType
         newHeader.defPARTID = defHeader.defPARTID
         newHeader.defDATIME = defHeader.defDATIME
@@ -408,23 +408,23 @@ Public Class dgTranslator_Plugin
                     If new_meas.MeasName.Trim.Length > 0 Then
 
                         VALUESarrayLIST.Add(new_meas)
-                        char_translated = ""
+                        lineValues = ""
                         ' Nominal and single-sample loads store one value, "0". Otherwise the
                         ' sample values are joined with commas, which cannot appear inside a field
                         ' after the replacement above.
                         If defHeader.IsNominal = 1 Or nmblOFFSET Then
-                            char_translated &= "0"
+                            lineValues &= "0"
                         ElseIf MeasValueIdx > headers.GetUpperBound(0) Then
                             'add a column to handle singular file with no sample ID.
-                            char_translated &= "0"
+                            lineValues &= "0"
                             nmblOFFSET = True
                         Else
                             For j As Integer = MeasValueIdx To headers.GetUpperBound(0)
-                                If j > MeasValueIdx Then char_translated &= ","
-                                char_translated &= headers(j)
+                                If j > MeasValueIdx Then lineValues &= ","
+                                lineValues &= headers(j)
                             Next
                         End If
-                        LineArray.Add(char_translated)
+                        LineArray.Add(lineValues)
                         valueLineCount += 1
 
                     End If
@@ -435,7 +435,7 @@ Public Class dgTranslator_Plugin
             Dim ynom As Double = 0.0
             Dim znom As Double = 0.0
             Dim meas_name As String = ""
-            Dim initialized As String = ""
+            Dim groupName As String = ""
             ' Sorting by name makes each feature's rows contiguous, so the X, Y and Z nominals can
             ' be gathered per feature and copied onto all of its rows. For example, rows X nom
             ' 100, Y nom 20 and Z nom 5 give each row of that feature xnom 100, ynom 20 and znom
@@ -443,28 +443,28 @@ Public Class dgTranslator_Plugin
             VALUESarrayLIST.Sort(AddressOf meas_index_sort)
             For Each m As meas_with_index In VALUESarrayLIST
                 meas_name = m.MeasName
-                If initialized = "" Then
-                    initialized = meas_name
+                If groupName = "" Then
+                    groupName = meas_name
                 End If
-                If meas_name <> initialized Then
+                If meas_name <> groupName Then
                     Dim recordInit As Integer = -1
                     ' Relies on the name grouping: the scan stops at the first different name
                     ' after the group starts.
                     For Each m1 As meas_with_index In VALUESarrayLIST
-                        If m1.MeasName = initialized Then
+                        If m1.MeasName = groupName Then
                             recordInit = 1
                             m1.xnom = xnom
                             m1.ynom = ynom
                             m1.znom = znom
                         End If
-                        If m1.MeasName <> initialized And recordInit = 1 Then
+                        If m1.MeasName <> groupName And recordInit = 1 Then
                             Exit For
                         End If
                     Next
                     xnom = 0.0
                     ynom = 0.0
                     znom = 0.0
-                    initialized = meas_name
+                    groupName = meas_name
                 End If
 
                 Select Case m.MeasDir.ToUpper
@@ -495,7 +495,6 @@ Public Class dgTranslator_Plugin
                 ' Skips slots left unfilled by the blank-ID columns above.
                 If SampleArray(i) Is Nothing Then Continue For
                 recCount = i
-                Dim SampleObj As Dcs_DataPullSession_ChildInfo = SampleArray(i)
                 Sequence = SampleArray(recCount).S_SequenceNumber
                 Date_Time = SampleArray(recCount).S_DateTime
                 If Not UseBatchName Then
@@ -509,10 +508,10 @@ Public Class dgTranslator_Plugin
                 Dim measTypeArray(valueLineCount) As Dcs_DataPullSessionInfo.MEASTYPE
 
                 For j = 0 To VALUESarrayLIST.Count - 1
-                    Dim SecondArray() As String = Split(LineArray(j), ",")
+                    Dim sampleValues() As String = Split(LineArray(j), ",")
                     ' Column i of the value line belongs to sample i. A line with fewer values
                     ' than samples throws here and is handled by the outer Catch.
-                    VALUESarrayLIST(j).actl = text2DoubleOrNull(SecondArray(i))
+                    VALUESarrayLIST(j).actl = text2DoubleOrNull(sampleValues(i))
                     If measTypeRead Then
                         ' In a DEV column the file value is a deviation, so the nominal is added.
                         ' For example, nom 10 and value 0.2 give actl 10.2.
@@ -750,8 +749,7 @@ Public Class dgTranslator_Plugin
             Return dblNULLVALUE
         End If
         Try
-            Dim tmpValue As Double = CDbl(str)
-            retValue = tmpValue
+            retValue = CDbl(str)
         Catch ex As Exception
             retValue = dblNULLVALUE
         End Try
