@@ -88,6 +88,14 @@ Public Class Db2Tests
     End Sub
 
     <Fact>
+    Public Sub AFailedWriteReturnsZeroAndLogsWhy()
+        Dim header As New HeadRecType
+        header.defOutFileName = Folder
+        Assert.Equal(0, Export(header, False, "J1", {Meas("P1", "X", 10, 10)}))
+        Assert.Contains("dcsWrite_MELDELIA_DB2_CSV_FROM_MEASTYPE_ARRAY error: ", File.ReadAllText(Path.Combine(Folder, "log.txt")))
+    End Sub
+
+    <Fact>
     Public Sub NullMarkerIsWrittenAsAnEmptyCell()
         Export("", False, "J1", Meas("P1", "X", 10, 99999999.0), Meas("P2", "X", 10, 10.5))
         Assert.Equal("J1,03/04/2026,05:06:07,,Late,,10.500000", Lines().Last())

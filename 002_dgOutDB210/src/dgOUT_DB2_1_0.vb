@@ -374,7 +374,7 @@ Public Class dgOUT_DB2_1_0
             End Using
 
         Catch ex As Exception
-
+            AddStatusLog("dcsWrite_MELDELIA_DB2_CSV_FROM_MEASTYPE_ARRAY error: " & ex.Message, LogFile, seTypes.Information)
         End Try
         Return THIS_PROCEDCURE_FAILED
     End Function
@@ -547,7 +547,7 @@ Public Class dgOUT_DB2_1_0
                 mystreamWriter.Close()
             End Using
         Catch ex As Exception
-
+            AddStatusLog("adcsWrite_MELDELIA_DB2_CSV_from_MEASTYPE_ARRAY error: " & ex.Message, LogFile, seTypes.Information)
         End Try
     End Function
     Public Property OriginalFileName() As String Implements PluginInterface.IOutputPlugin.OriginalFileName
